@@ -1,0 +1,8 @@
+Module main
+    ''' <summary>
+    ''' This shows the default instance without blocking, so it returns at once.
+    ''' </summary>
+    Sub a()
+        frmReportadeador.Show()
+    End Sub
+End Module
