@@ -53,6 +53,270 @@ Partial Public Class frmReportadeador
     Friend WithEvents txtI2Placa As System.Windows.Forms.TextBox
     Friend WithEvents txtI2LineaTransportista As System.Windows.Forms.TextBox
 
+    Private WithEvents ws As New oblatixReferencia.wsReportes
+
+    Private Sub frmReportadeador_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        For i = 0 To 59
+            If i < 24 Then
+                cmbHoraIni.Items.Add(i.ToString("00"))
+                cmbHoraFin.Items.Add(i.ToString("00"))
+            End If
+            cmbMinIni.Items.Add(i.ToString("00"))
+            cmbMinFin.Items.Add(i.ToString("00"))
+        Next
+        ActualizarLista()
+        Habilitar(False)
+    End Sub
+
+    Private Sub dGrid_SelectionChanged(sender As Object, e As EventArgs) Handles dGrid.SelectionChanged
+        LimpiarCampos()
+        LimpiarFotos()
+        LlenarCampos()
+    End Sub
+
+    Private Sub btnNuevo_Click(sender As Object, e As EventArgs) Handles btnNuevo.Click
+        LimpiarCampos()
+        LimpiarFotos()
+        Habilitar(True)
+    End Sub
+
+    Private Sub btnEditar_Click(sender As Object, e As EventArgs) Handles btnEditar.Click
+        Habilitar(True)
+    End Sub
+
+    Private Sub btnCancelar_Click(sender As Object, e As EventArgs) Handles btnCancelar.Click
+        Habilitar(False)
+        LimpiarCampos()
+        LimpiarFotos()
+        LlenarCampos()
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        MostrarContenedor(FilaContenedor(2), True)
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        MostrarContenedor(FilaContenedor(3), True)
+    End Sub
+
+    Private Sub btnEliminar_Click(sender As Object, e As EventArgs) Handles btnEliminar.Click
+        Using conn As New SqlCeConnection(ConfigurationManager.ConnectionStrings("cnnString").ToString())
+            Dim comm As New SqlCeCommand("UPDATE tblReportes SET eliminado=1 WHERE id=@id", conn)
+            comm.Parameters.AddWithValue("@id", txtId.Text)
+            conn.Open()
+            comm.ExecuteNonQuery()
+        End Using
+        ActualizarLista()
+        LimpiarCampos()
+        LimpiarFotos()
+        LlenarCampos()
+    End Sub
+
+    Private Sub btnFotos_Click(sender As Object, e As EventArgs) Handles btnFotos.Click
+        Using dialogo As New OpenFileDialog With {.Multiselect = True, .Filter = "Imágenes|*.jpg;*.jpeg;*.png;*.bmp;*.gif"}
+            If dialogo.ShowDialog() <> DialogResult.OK Then Return
+            For Each ruta In dialogo.FileNames
+                AgregarFoto(ruta)
+            Next
+        End Using
+    End Sub
+
+    Private Sub AgregarFoto(ByVal ruta As String)
+        Dim foto As New PictureBox With {.Size = New Size(100, 75), .SizeMode = PictureBoxSizeMode.Zoom}
+        foto.Load(ruta)
+        AddHandler foto.Click, Sub() PictureBox1.Image = foto.Image
+        flPanel.Controls.Add(foto)
+    End Sub
+
+    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
+        frmZoom.PictureBox1.Image = PictureBox1.Image
+        frmZoom.Show()
+    End Sub
+
+    Private Sub btnCrecer_Click(sender As Object, e As EventArgs) Handles btnCrecer.Click
+        SplitContainer1.Panel1Collapsed = Not SplitContainer1.Panel1Collapsed
+    End Sub
+
+    Private Sub btnGenerar_Click(sender As Object, e As EventArgs) Handles btnGenerar.Click
+        Dim archivo As String = "r" & txtId.Text & ".pdf"
+        If RadioButton7.Checked Then
+            Dim frm As New frmRptPlantilla7 With {.rptId = CLng(txtId.Text), .rptArchivoPDF = archivo}
+            frm.Show()
+        ElseIf RadioButton8.Checked Then
+            Dim frm As New frmRptPlantilla8 With {.rptId = CLng(txtId.Text), .rptArchivoPDF = archivo}
+            frm.Show()
+        ElseIf RadioButton9.Checked Then
+            Dim frm As New frmRptPlantilla9 With {.rptId = CLng(txtId.Text), .rptArchivoPDF = archivo}
+            frm.Show()
+        Else
+            MsgBox("La plantilla de este reporte no tiene formato de impresión.", MsgBoxStyle.Information)
+            Return
+        End If
+        Using conn As New SqlCeConnection(ConfigurationManager.ConnectionStrings("cnnString").ToString())
+            Dim comm As New SqlCeCommand("UPDATE tblReportes SET archivoPDF=@archivoPDF WHERE id=@id", conn)
+            comm.Parameters.AddWithValue("@archivoPDF", archivo)
+            comm.Parameters.AddWithValue("@id", txtId.Text)
+            conn.Open()
+            comm.ExecuteNonQuery()
+        End Using
+        ActualizarLista()
+    End Sub
+
+    Private Sub btnArchivo_Click(sender As Object, e As EventArgs) Handles btnArchivo.Click
+        ' The report forms write their PDF files under c:\JalreNo\.
+        Process.Start("c:\JalreNo\" & txtArchivo.Text)
+    End Sub
+
+    Private Sub btnSincronizar_Click(sender As Object, e As EventArgs) Handles btnSincronizar.Click
+        ws.mostrar_reportesAsync(Nothing)
+    End Sub
+
+    Private Sub btnEnviar_Click(sender As Object, e As EventArgs) Handles btnEnviar.Click
+        ws.enviar_respuestaAsync(CLng(txtId.Text), XmlReporte(CType(dGrid.CurrentRow.DataBoundItem, DataRowView).Row), Nothing)
+    End Sub
+
+    Private Sub ws_mostrar_reportesCompleted(sender As Object, e As oblatixReferencia.mostrar_reportesCompletedEventArgs) Handles ws.mostrar_reportesCompleted
+        If e.Error IsNot Nothing Then
+            MsgBox("No se pudo sincronizar: " & e.Error.Message, MsgBoxStyle.Exclamation)
+            Return
+        End If
+        ' The service lists the ids of the reports it holds, separated by commas.
+        Dim guardados = e.Result.Split(","c)
+        Dim tabla As New DataTable("tblReportes")
+        Using conn As New SqlCeConnection(ConfigurationManager.ConnectionStrings("cnnString").ToString())
+            Dim da As New SqlCeDataAdapter("SELECT * FROM tblReportes WHERE sincronizado = 0", conn)
+            da.Fill(tabla)
+        End Using
+        For Each fila As DataRow In tabla.Rows
+            If guardados.Contains(fila("id").ToString()) Then
+                ws.actualizar_reporteAsync(CLng(fila("id")), XmlReporte(fila), fila("id"))
+            Else
+                ws.guardar_reporteAsync(CLng(fila("id")), XmlReporte(fila), fila("id"))
+            End If
+        Next
+    End Sub
+
+    Private Sub ws_reporteCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles ws.guardar_reporteCompleted, ws.actualizar_reporteCompleted
+        If e.Error IsNot Nothing Then
+            MsgBox("El reporte " & e.UserState.ToString() & " no se sincronizó: " & e.Error.Message, MsgBoxStyle.Exclamation)
+            Return
+        End If
+        Using conn As New SqlCeConnection(ConfigurationManager.ConnectionStrings("cnnString").ToString())
+            Dim comm As New SqlCeCommand("UPDATE tblReportes SET sincronizado=1 WHERE id=@id", conn)
+            comm.Parameters.AddWithValue("@id", e.UserState)
+            conn.Open()
+            comm.ExecuteNonQuery()
+        End Using
+        ActualizarLista()
+    End Sub
+
+    Private Sub ws_enviar_respuestaCompleted(sender As Object, e As oblatixReferencia.enviar_respuestaCompletedEventArgs) Handles ws.enviar_respuestaCompleted
+        If e.Error IsNot Nothing Then
+            MsgBox("No se pudo enviar el reporte: " & e.Error.Message, MsgBoxStyle.Exclamation)
+        Else
+            MsgBox(e.Result, MsgBoxStyle.Information)
+        End If
+    End Sub
+
+    ''' <summary>The report's row as the XML of a one-row tblReportes, as it is sent to the web service.</summary>
+    Private Function XmlReporte(ByVal fila As DataRow) As String
+        Dim tabla = fila.Table.Clone()
+        tabla.TableName = "tblReportes"
+        tabla.ImportRow(fila)
+        Dim escritor As New IO.StringWriter()
+        tabla.WriteXml(escritor)
+        Return escritor.ToString()
+    End Function
+
+    Private Sub Habilitar(ByVal habilitado As Boolean)
+        For Each control As Control In Campos().Concat({fecha, gbPlantilla, Button1, Button2, btnFotos, btnGuardar})
+            control.Enabled = habilitado
+        Next
+    End Sub
+
+    Private Sub LimpiarCampos()
+        For Each control As Control In Campos().Concat({txtId, txtArchivo})
+            control.Text = ""
+        Next
+        fecha.Value = Today
+        For Each plantilla In Plantillas()
+            plantilla.Checked = False
+        Next
+        MostrarContenedor(FilaContenedor(2), False)
+        MostrarContenedor(FilaContenedor(3), False)
+    End Sub
+
+    Private Sub LimpiarFotos()
+        flPanel.Controls.Clear()
+        PictureBox1.Image = Nothing
+    End Sub
+
+    ''' <summary>Shows the report selected in the list.</summary>
+    Private Sub LlenarCampos()
+        If dGrid.CurrentRow Is Nothing Then Return
+        Dim fila As DataRow = CType(dGrid.CurrentRow.DataBoundItem, DataRowView).Row
+        txtId.Text = fila("id").ToString()
+        If Not IsDBNull(fila("fecha")) Then fecha.Value = CDate(fila("fecha"))
+        For i = 0 To 8
+            Plantillas()(i).Checked = fila("plantilla").ToString() = Chr(Asc("A") + i)
+        Next
+        txtExportador.Text = fila("exportador").ToString()
+        txtNoRemision.Text = fila("noRemision").ToString()
+        txtNaviera.Text = fila("naviera").ToString()
+        txtBuque.Text = fila("buque").ToString()
+        txtMercancia.Text = fila("mercancia").ToString()
+        txtArea.Text = fila("area").ToString()
+        txtDanio.Text = fila("danio").ToString()
+        txtNoBooking.Text = fila("noBooking").ToString()
+        txtInspector.Text = fila("inspector").ToString()
+        txtOperador.Text = fila("operador").ToString()
+        txtTransportista.Text = fila("transportista").ToString()
+        txtPlacas.Text = fila("placas").ToString()
+        txtNoEconomico.Text = fila("noEconomico").ToString()
+        txtResultado.Text = fila("resultado").ToString()
+        txtArchivo.Text = fila("archivoPDF").ToString()
+        GenerarHorario2(fila("tiempoins").ToString())
+
+        ' One row of boxes per entry of the comma-separated lists; a container's first box holds its
+        ' four-letter prefix, the second the rest.
+        Dim contenedores() As String = fila("contenedor").ToString().Split(","c)
+        Dim bultos() As String = fila("noBultos").ToString().Split(","c)
+        Dim cajas(,) As TextBox = {{txtContenedor, txtContenedor2, txtNoBultos}, {txt2Contenedor, txt2Contenedor2, txt2NoBultos}, {txt3Contenedor, txt3Contenedor2, txt3NoBultos}}
+        For i = 0 To Math.Min(contenedores.Length, 3) - 1
+            If i > 0 Then MostrarContenedor(FilaContenedor(i + 1), True)
+            cajas(i, 0).Text = Mid(contenedores(i), 1, 4)
+            cajas(i, 1).Text = Mid(contenedores(i), 5)
+            If i < bultos.Length Then cajas(i, 2).Text = bultos(i)
+        Next
+
+        If fila("fotos").ToString() <> "" Then
+            For Each nombre In fila("fotos").ToString().Split(","c)
+                AgregarFoto(IO.Path.Combine(CarpetaFotos(CInt(fila("id"))), nombre))
+            Next
+        End If
+    End Sub
+
+    Private Function Campos() As Control()
+        Return {txtExportador, txtNoRemision, txtNaviera, txtBuque, txtMercancia, txtArea, txtDanio, txtNoBooking, txtInspector, txtOperador, txtTransportista, txtPlacas, txtNoEconomico, txtResultado,
+                txtContenedor, txtContenedor2, txtNoBultos, txt2Contenedor, txt2Contenedor2, txt2NoBultos, txt3Contenedor, txt3Contenedor2, txt3NoBultos, cmbHoraIni, cmbMinIni, cmbHoraFin, cmbMinFin}
+    End Function
+
+    Private Function Plantillas() As RadioButton()
+        Return {RadioButton1, RadioButton2, RadioButton3, RadioButton4, RadioButton5, RadioButton6, RadioButton7, RadioButton8, RadioButton9}
+    End Function
+
+    ''' <summary>The boxes and labels of the second or third container row.</summary>
+    Private Function FilaContenedor(ByVal numero As Integer) As Control()
+        If numero = 2 Then Return {lbl2Contenedor, txt2Contenedor, lbl2Contenedor2, txt2Contenedor2, lbl2NoBultos, txt2NoBultos}
+        Return {lbl3Contenedor, txt3Contenedor, lbl3Contenedor2, txt3Contenedor2, lbl3NoBultos, txt3NoBultos}
+    End Function
+
+    Private Sub MostrarContenedor(ByVal fila As Control(), ByVal visible As Boolean)
+        For Each control In fila
+            control.Visible = visible
+        Next
+    End Sub
+
 #Region "Bases de datos"
 
     Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
@@ -184,6 +448,61 @@ Partial Public Class frmReportadeador
             cmbMinFin.Text = ""
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Inserts an empty report, takes its id and saves the fields into it with Actualizar_Reporte, so
+    ''' that a new report gets the same columns and values as an edited one.
+    ''' </summary>
+    Private Sub Guardar_NuevoReporte()
+        Using conn As New SqlCeConnection(ConfigurationManager.ConnectionStrings("cnnString").ToString())
+            Dim comm As New SqlCeCommand("INSERT INTO tblReportes (eliminado, sincronizado) VALUES (@eliminado, @sincronizado)", conn)
+            comm.Parameters.AddWithValue("@eliminado", 0)
+            comm.Parameters.AddWithValue("@sincronizado", 0)
+            conn.Open()
+            comm.ExecuteNonQuery()
+            txtId.Text = New SqlCeCommand("SELECT MAX(id) FROM tblReportes", conn).ExecuteScalar().ToString()
+        End Using
+        Actualizar_Reporte()
+    End Sub
+
+    ''' <summary>Fills the list with the reports not deleted, keeping the shown report selected.</summary>
+    Private Sub ActualizarLista()
+        Dim id As String = txtId.Text
+        Dim tabla As New DataTable("tblReportes")
+        Using conn As New SqlCeConnection(ConfigurationManager.ConnectionStrings("cnnString").ToString())
+            Dim da As New SqlCeDataAdapter("SELECT * FROM tblReportes WHERE eliminado = 0", conn)
+            da.Fill(tabla)
+        End Using
+        dGrid.DataSource = tabla
+        For Each fila As DataGridViewRow In dGrid.Rows
+            If fila.Cells("id").Value.ToString() = id Then dGrid.CurrentCell = fila.Cells(0)
+        Next
+    End Sub
+
+    Private Function CarpetaFotos(ByVal id As Integer) As String
+        Return IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "fotos", id.ToString())
+    End Function
+
+    ''' <summary>
+    ''' Copies the photos in flPanel to the report's folder of photos and names them in its fotos column.
+    ''' </summary>
+    Private Sub GuardarFotos(ByVal id As Integer)
+        Dim carpeta As String = CarpetaFotos(id)
+        CreateDirectory(carpeta)
+        Dim nombres As New List(Of String)
+        For Each foto As PictureBox In flPanel.Controls
+            Dim destino As String = IO.Path.Combine(carpeta, IO.Path.GetFileName(foto.ImageLocation))
+            If foto.ImageLocation <> destino Then IO.File.Copy(foto.ImageLocation, destino, True)
+            nombres.Add(IO.Path.GetFileName(destino))
+        Next
+        Using conn As New SqlCeConnection(ConfigurationManager.ConnectionStrings("cnnString").ToString())
+            Dim comm As New SqlCeCommand("UPDATE tblReportes SET fotos=@fotos WHERE id=@id", conn)
+            comm.Parameters.AddWithValue("@fotos", String.Join(",", nombres))
+            comm.Parameters.AddWithValue("@id", id)
+            conn.Open()
+            comm.ExecuteNonQuery()
+        End Using
     End Sub
 
 #End Region

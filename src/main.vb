@@ -5,4 +5,8 @@ Module main
     Sub a()
         frmReportadeador.Show()
     End Sub
+
+    Sub Main()
+        Application.Run(frmReportadeador)
+    End Sub
 End Module

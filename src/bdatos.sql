@@ -1,0 +1,28 @@
+-- The table of the report database (bdatos.sdf), as bdatosDS describes it.
+CREATE TABLE tblReportes (
+    id INTEGER PRIMARY KEY AUTOINCREMENT,
+    folio NVARCHAR(10),
+    fecha DATETIME,
+    plantilla NVARCHAR(1),
+    exportador NVARCHAR(200),
+    noRemision NVARCHAR(30),
+    naviera NVARCHAR(100),
+    buque NVARCHAR(100),
+    contenedor NVARCHAR(100),
+    mercancia NVARCHAR(100),
+    noBultos NVARCHAR(100),
+    inspector NVARCHAR(250),
+    operador NVARCHAR(250),
+    tiempoins NVARCHAR(100),
+    transportista NVARCHAR(100),
+    placas NVARCHAR(100),
+    noEconomico NVARCHAR(30),
+    resultado NVARCHAR(50),
+    eliminado INT,
+    sincronizado INT,
+    fotos NVARCHAR(4000),
+    archivoPDF NVARCHAR(250),
+    area NVARCHAR(100),
+    danio NVARCHAR(250),
+    noBooking NVARCHAR(50)
+);
