@@ -163,8 +163,14 @@ Partial Public Class frmReportadeador
     End Sub
 
     Private Sub btnArchivo_Click(sender As Object, e As EventArgs) Handles btnArchivo.Click
-        ' The report forms write their PDF files under c:\JalreNo\.
-        Process.Start("c:\JalreNo\" & txtArchivo.Text)
+        ' The report forms write their PDF files under c:\JalreNo\. Windows opens a file with its viewer
+        ' through the shell; elsewhere xdg-open does.
+        Dim ruta As String = IO.Path.GetFullPath("c:\JalreNo\" & txtArchivo.Text)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", """" & ruta & """")
+        Else
+            Process.Start(ruta)
+        End If
     End Sub
 
     Private Sub btnSincronizar_Click(sender As Object, e As EventArgs) Handles btnSincronizar.Click
