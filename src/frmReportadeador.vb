@@ -100,12 +100,7 @@ Partial Public Class frmReportadeador
     End Sub
 
     Private Sub btnEliminar_Click(sender As Object, e As EventArgs) Handles btnEliminar.Click
-        Using conn As New SqlCeConnection(ConfigurationManager.ConnectionStrings("cnnString").ToString())
-            Dim comm As New SqlCeCommand("UPDATE tblReportes SET eliminado=1 WHERE id=@id", conn)
-            comm.Parameters.AddWithValue("@id", txtId.Text)
-            conn.Open()
-            comm.ExecuteNonQuery()
-        End Using
+        ActualizarColumna(txtId.Text, "eliminado", 1)
         ActualizarLista()
         LimpiarCampos()
         LimpiarFotos()
@@ -152,13 +147,7 @@ Partial Public Class frmReportadeador
             MsgBox("La plantilla de este reporte no tiene formato de impresión.", MsgBoxStyle.Information)
             Return
         End If
-        Using conn As New SqlCeConnection(ConfigurationManager.ConnectionStrings("cnnString").ToString())
-            Dim comm As New SqlCeCommand("UPDATE tblReportes SET archivoPDF=@archivoPDF WHERE id=@id", conn)
-            comm.Parameters.AddWithValue("@archivoPDF", archivo)
-            comm.Parameters.AddWithValue("@id", txtId.Text)
-            conn.Open()
-            comm.ExecuteNonQuery()
-        End Using
+        ActualizarColumna(txtId.Text, "archivoPDF", archivo)
         ActualizarLista()
     End Sub
 
@@ -207,12 +196,7 @@ Partial Public Class frmReportadeador
             MsgBox("El reporte " & e.UserState.ToString() & " no se sincronizó: " & e.Error.Message, MsgBoxStyle.Exclamation)
             Return
         End If
-        Using conn As New SqlCeConnection(ConfigurationManager.ConnectionStrings("cnnString").ToString())
-            Dim comm As New SqlCeCommand("UPDATE tblReportes SET sincronizado=1 WHERE id=@id", conn)
-            comm.Parameters.AddWithValue("@id", e.UserState)
-            conn.Open()
-            comm.ExecuteNonQuery()
-        End Using
+        ActualizarColumna(e.UserState, "sincronizado", 1)
         ActualizarLista()
     End Sub
 
@@ -502,9 +486,14 @@ Partial Public Class frmReportadeador
             If foto.ImageLocation <> destino Then IO.File.Copy(foto.ImageLocation, destino, True)
             nombres.Add(IO.Path.GetFileName(destino))
         Next
+        ActualizarColumna(id, "fotos", String.Join(",", nombres))
+    End Sub
+
+    ''' <summary>Sets one column of the report with the given id.</summary>
+    Private Sub ActualizarColumna(ByVal id As Object, ByVal columna As String, ByVal valor As Object)
         Using conn As New SqlCeConnection(ConfigurationManager.ConnectionStrings("cnnString").ToString())
-            Dim comm As New SqlCeCommand("UPDATE tblReportes SET fotos=@fotos WHERE id=@id", conn)
-            comm.Parameters.AddWithValue("@fotos", String.Join(",", nombres))
+            Dim comm As New SqlCeCommand("UPDATE tblReportes SET " & columna & "=@valor WHERE id=@id", conn)
+            comm.Parameters.AddWithValue("@valor", valor)
             comm.Parameters.AddWithValue("@id", id)
             conn.Open()
             comm.ExecuteNonQuery()
