@@ -211,7 +211,6 @@ Partial Public Class frmReportadeador
     ''' <summary>The report's row as the XML of a one-row tblReportes, as it is sent to the web service.</summary>
     Private Function XmlReporte(ByVal fila As DataRow) As String
         Dim tabla = fila.Table.Clone()
-        tabla.TableName = "tblReportes"
         tabla.ImportRow(fila)
         Dim escritor As New IO.StringWriter()
         tabla.WriteXml(escritor)
