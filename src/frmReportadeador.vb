@@ -69,6 +69,8 @@ Partial Public Class frmReportadeador
     End Sub
 
     Private Sub dGrid_SelectionChanged(sender As Object, e As EventArgs) Handles dGrid.SelectionChanged
+        ' The grid clears its selection while the form is disposed; its boxes are gone by then.
+        If Disposing Then Return
         LimpiarCampos()
         LimpiarFotos()
         LlenarCampos()
@@ -153,10 +155,10 @@ Partial Public Class frmReportadeador
 
     Private Sub btnArchivo_Click(sender As Object, e As EventArgs) Handles btnArchivo.Click
         ' The report forms write their PDF files under c:\JalreNo\. Windows opens a file with its viewer
-        ' through the shell; elsewhere xdg-open does.
+        ' through the shell; elsewhere xdg-open does, given the path as Mono maps it (MONO_IOMAP=all).
         Dim ruta As String = IO.Path.GetFullPath("c:\JalreNo\" & txtArchivo.Text)
         If Environment.OSVersion.Platform = PlatformID.Unix Then
-            Process.Start("xdg-open", """" & ruta & """")
+            Process.Start("xdg-open", """" & ruta.Replace("\"c, "/"c) & """")
         Else
             Process.Start(ruta)
         End If

@@ -23,6 +23,8 @@ Public MustInherit Class PruebaConFormulario
 
     Protected Sub New()
         Ejecutar("DELETE FROM tblReportes")
+        ' The report forms write their PDF files there, as on Windows.
+        IO.Directory.CreateDirectory("c:/JalreNo")
         ' A message box is read and closed, and a file dialog picks rutasPorElegir, as a user would.
         AddHandler vigilante.Tick,
             Sub()

@@ -3,9 +3,10 @@ Imports JalreNo.bdatosDSTableAdapters
 Public Class ImpresionTests
     Inherits PruebaConFormulario
 
-    ''' <summary>The text of a PDF file, as pdftotext reads it.</summary>
+    ''' <summary>The text of a PDF file written under c:\JalreNo\, or of the file at a full path, as pdftotext reads it.</summary>
     Private Shared Function TextoPdf(archivo As String) As String
-        Dim info As New ProcessStartInfo("pdftotext", """" & IO.Path.GetFullPath("c:\JalreNo\" & archivo) & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Dim ruta = If(IO.Path.IsPathRooted(archivo), archivo, IO.Path.GetFullPath("c:\JalreNo\" & archivo).Replace("\"c, "/"c))
+        Dim info As New ProcessStartInfo("pdftotext", """" & ruta & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}
         Using p = Process.Start(info)
             Dim texto = p.StandardOutput.ReadToEnd()
             p.WaitForExit()
@@ -78,7 +79,9 @@ Public Class ImpresionTests
             Clic(frm.btnGenerar)
             Clic(frm.btnArchivo)
             Esperar(Function() IO.File.Exists(abierto) AndAlso IO.File.ReadAllText(abierto) <> "")
-            Assert.Equal(IO.Path.GetFullPath("c:\JalreNo\r" & id & ".pdf"), IO.File.ReadAllText(abierto))
+            Dim pdf = IO.File.ReadAllText(abierto)
+            Assert.EndsWith("/c:/JalreNo/r" & id & ".pdf", pdf)
+            Assert.Contains("Exportador: Exportadora H", TextoPdf(pdf))
         Finally
             Environment.SetEnvironmentVariable("PATH", ruta)
         End Try

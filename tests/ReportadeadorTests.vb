@@ -101,6 +101,24 @@ Public Class ReportadeadorTests
     End Sub
 
     <Fact>
+    Public Sub CerrarConUnReporteElegidoNoFalla()
+        Dim adaptador As New tblReportesTableAdapter()
+        adaptador.Insert("", #2026-01-02#, "D", "Uno", "", "", "", "ABCU1,DEFU2", "", "1,2", "", "", "", "", "", "", "", "", "", "", 0, 0, "", "")
+        Dim frm = Abrir()
+        Dim errores As New List(Of Exception)
+        Dim anotar As Threading.ThreadExceptionEventHandler = Sub(s, e) errores.Add(e.Exception)
+        AddHandler Application.ThreadException, anotar
+        Try
+            frm.Close()
+            Application.DoEvents()
+        Finally
+            RemoveHandler Application.ThreadException, anotar
+        End Try
+        Assert.Empty(errores)
+        Assert.True(frm.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub EliminarMarcaElReporte()
         Dim frm = Abrir()
         Dim primero = NuevoReporte(frm, "Uno", frm.RadioButton1)
