@@ -328,9 +328,10 @@ Partial Public Class frmReportadeador
         ' ConnectionStrings returns Nothing for a missing "cnnString" entry, so ToString throws
         ' before anything is written.
         Dim conn = New SqlCeConnection(ConfigurationManager.ConnectionStrings("cnnString").ToString())
+        Dim comm As SqlCeCommand = Nothing
         Try
             Dim query As String = "UPDATE tblReportes SET folio=@folio,fecha=@fecha,plantilla=@plantilla,exportador=@exportador,noRemision=@noRemision,naviera=@naviera,buque=@buque,contenedor=@contenedor,mercancia=@mercancia,noBultos=@noBultos,area=@area,danio=@danio,noBooking=@noBooking,inspector=@inspector,operador=@operador,tiempoins=@tiempoins,transportista=@transportista,placas=@placas,noEconomico=@noEconomico,resultado=@resultado,eliminado=@eliminado,sincronizado=@sincronizado,fotos=@fotos WHERE id=@id"
-            Dim comm As New SqlCeCommand(query, conn)
+            comm = New SqlCeCommand(query, conn)
 
             conn.Open()
             'obtener tipo de reporte
@@ -407,8 +408,9 @@ Partial Public Class frmReportadeador
             End If
 
         Finally
-            ' The connection is disposed even when a step throws. The exception still reaches the
-            ' caller.
+            ' The command and the connection are disposed even when a step throws. The exception
+            ' still reaches the caller.
+            If comm IsNot Nothing Then comm.Dispose()
             If conn IsNot Nothing Then conn.Dispose()
         End Try
 
@@ -446,13 +448,14 @@ Partial Public Class frmReportadeador
     ''' that a new report gets the same columns and values as an edited one.
     ''' </summary>
     Private Sub Guardar_NuevoReporte()
-        Using conn As New SqlCeConnection(ConfigurationManager.ConnectionStrings("cnnString").ToString())
-            Dim comm As New SqlCeCommand("INSERT INTO tblReportes (eliminado, sincronizado) VALUES (@eliminado, @sincronizado)", conn)
+        Using conn As New SqlCeConnection(ConfigurationManager.ConnectionStrings("cnnString").ToString()),
+              comm As New SqlCeCommand("INSERT INTO tblReportes (eliminado, sincronizado) VALUES (@eliminado, @sincronizado)", conn),
+              ultimo As New SqlCeCommand("SELECT MAX(id) FROM tblReportes", conn)
             comm.Parameters.AddWithValue("@eliminado", 0)
             comm.Parameters.AddWithValue("@sincronizado", 0)
             conn.Open()
             comm.ExecuteNonQuery()
-            txtId.Text = New SqlCeCommand("SELECT MAX(id) FROM tblReportes", conn).ExecuteScalar().ToString()
+            txtId.Text = ultimo.ExecuteScalar().ToString()
         End Using
         Actualizar_Reporte()
     End Sub
@@ -492,8 +495,8 @@ Partial Public Class frmReportadeador
 
     ''' <summary>Sets one column of the report with the given id.</summary>
     Private Sub ActualizarColumna(ByVal id As Object, ByVal columna As String, ByVal valor As Object)
-        Using conn As New SqlCeConnection(ConfigurationManager.ConnectionStrings("cnnString").ToString())
-            Dim comm As New SqlCeCommand("UPDATE tblReportes SET " & columna & "=@valor WHERE id=@id", conn)
+        Using conn As New SqlCeConnection(ConfigurationManager.ConnectionStrings("cnnString").ToString()),
+              comm As New SqlCeCommand("UPDATE tblReportes SET " & columna & "=@valor WHERE id=@id", conn)
             comm.Parameters.AddWithValue("@valor", valor)
             comm.Parameters.AddWithValue("@id", id)
             conn.Open()

@@ -23,7 +23,10 @@ Public Class frmRptPlantilla9
         ' A file name such as "r1.pdf" gives c:\JalreNo\r1.pdf, and any existing file is
         ' overwritten.
         file = New IO.FileStream(rutaArchivo & rptArchivoPDF, IO.FileMode.Create)
-        file.Write(bytes, 0, bytes.Length)
-        file.Close()
+        Try
+            file.Write(bytes, 0, bytes.Length)
+        Finally
+            file.Close()
+        End Try
     End Sub
 End Class

@@ -84,6 +84,7 @@ Namespace System.Data.SqlServerCe
     End Class
 
     Public Class SqlCeCommand
+        Implements IDisposable
         Public Property CommandText As String
         Public Property CommandType As CommandType = CommandType.Text
         Public Property Connection As SqlCeConnection
@@ -109,6 +110,10 @@ Namespace System.Data.SqlServerCe
                 Return c.ExecuteScalar()
             End Using
         End Function
+
+        ''' <summary>Holds nothing to release: each call above disposes its own SqliteCommand.</summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
 
         Friend Function ToSqlite() As SqliteCommand
             Dim c As New SqliteCommand(CommandText, Connection.Inner) With {.CommandType = CommandType}
