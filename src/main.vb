@@ -2,7 +2,7 @@ Module main
     ''' <summary>
     ''' This shows the default instance without blocking, so it returns at once.
     ''' </summary>
-    Sub a()
+    Sub MostrarReportadeador()
         frmReportadeador.Show()
     End Sub
 
