@@ -335,7 +335,6 @@ Partial Public Class frmReportadeador
 
             conn.Open()
             'obtener tipo de reporte
-            tipo = ""
             ' Later checks overwrite earlier ones, so the highest-numbered checked button wins.
             ' With none checked the template is saved as "".
             If RadioButton1.Checked = True Then tipo = "A"
@@ -419,10 +418,8 @@ Partial Public Class frmReportadeador
     ''' Builds the text that GenerarHorario2 reads back; it round-trips only when each box holds
     ''' exactly two characters.
     ''' </summary>
-    Private Function GenerarHorario()
-        Dim horario As String
-        horario = cmbHoraIni.Text + ":" + cmbMinIni.Text + " - " + cmbHoraFin.Text + ":" + cmbMinFin.Text
-        Return horario
+    Private Function GenerarHorario() As String
+        Return cmbHoraIni.Text + ":" + cmbMinIni.Text + " - " + cmbHoraFin.Text + ":" + cmbMinFin.Text
     End Function
 
     Private Sub GenerarHorario2(ByVal horario As String)
